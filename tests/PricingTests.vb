@@ -11,6 +11,14 @@ Public Class PricingTests
         Return form
     End Function
 
+    ''' <summary>Opens the window, enters an airflow of 2000 and picks BMA109.</summary>
+    Private Shared Function OpenWithBMA109() As Form1
+        Dim form = OpenForm()
+        form.NumericUpDown1.Value = 2000
+        Pick(form, "BMA109")
+        Return form
+    End Function
+
     ''' <summary>Picks a model as the user does: select it, then commit the selection.</summary>
     Private Shared Sub Pick(form As Form1, model As String)
         form.ComboBox1.SelectedItem = model
@@ -61,9 +69,7 @@ Public Class PricingTests
 
     <Fact>
     Public Sub TicksAddAndSubtractInTheGroupCaption()
-        Using form = OpenForm()
-            form.NumericUpDown1.Value = 2000
-            Pick(form, "BMA109")
+        Using form = OpenWithBMA109()
             form.cbfanFc.Checked = True
             form.cbFanPlen.Checked = True
             Assert.Equal("Fan - $400", form.GroupBox1.Text)
@@ -74,9 +80,7 @@ Public Class PricingTests
 
     <Fact>
     Public Sub ARadioGroupHoldsOnePriceAtATime()
-        Using form = OpenForm()
-            form.NumericUpDown1.Value = 2000
-            Pick(form, "BMA109")
+        Using form = OpenWithBMA109()
             ' Every model prices the inlet modules at 0, so give them prices that tell them apart.
             Form1.GlobalVariables.imlp = 10
             Form1.GlobalVariables.imh = 20
@@ -89,9 +93,7 @@ Public Class PricingTests
 
     <Fact>
     Public Sub CoilShowsAndHidesTheCoilChoices()
-        Using form = OpenForm()
-            form.NumericUpDown1.Value = 2000
-            Pick(form, "BMA109")
+        Using form = OpenWithBMA109()
             form.cbCoil.Checked = True
             Assert.True(form.GroupBox7.Visible)
             form.cbCoil.Checked = False
@@ -101,9 +103,7 @@ Public Class PricingTests
 
     <Fact>
     Public Sub FinalizeShowsTheSumOfTheSubtotals()
-        Using form = OpenForm()
-            form.NumericUpDown1.Value = 2000
-            Pick(form, "BMA109")
+        Using form = OpenWithBMA109()
             form.cbfanFc.Checked = True
             form.cbFanPlen.Checked = True
             form.BtnCalc.PerformClick()
