@@ -148,6 +148,8 @@ Public Class Form1
             ComboBox1.Items.Add("BMA218")
         ElseIf NumericUpDown1.Value > 19000 And NumericUpDown1.Value <= 20000 Then
             ComboBox1.Items.Add("BMA122")
+            ComboBox1.Items.Add("BMA125")
+            ComboBox1.Items.Add("BMA218")
         ElseIf NumericUpDown1.Value > 20000 And NumericUpDown1.Value <= 22000 Then
             ComboBox1.Items.Add("BMA125")
             ComboBox1.Items.Add("BMA127")
@@ -159,10 +161,8 @@ Public Class Form1
             ComboBox1.Items.Add("BMA220")
             ComboBox1.Items.Add("BMA222")
         ElseIf NumericUpDown1.Value > 25000 And NumericUpDown1.Value <= 28000 Then
-            ComboBox1.Items.Add("BMA118")
-            ComboBox1.Items.Add("BMA120")
-            ComboBox1.Items.Add("BMA215")
-            ComboBox1.Items.Add("BMA218")
+            ComboBox1.Items.Add("BMA127")
+            ComboBox1.Items.Add("BMA222")
         ElseIf NumericUpDown1.Value > 28000 And NumericUpDown1.Value <= 30000 Then
             ComboBox1.Items.Add("BMA127")
             ComboBox1.Items.Add("BMA130")

@@ -45,6 +45,8 @@ Public Class PricingTests
             Assert.Equal({"BMA109", "BMA112"}, Models(form))
             form.NumericUpDown1.Value = 3001
             Assert.Equal({"BMA112", "BMA115"}, Models(form))
+            form.NumericUpDown1.Value = 26000
+            Assert.Equal({"BMA127", "BMA222"}, Models(form))
         End Using
     End Sub
 
