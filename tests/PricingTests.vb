@@ -11,10 +11,10 @@ Public Class PricingTests
         Return form
     End Function
 
-    ''' <summary>Opens the window, enters an airflow of 2000 and picks BMA109.</summary>
+    ''' <summary>Opens the window, enters an airflow of 3000, which also offers BMA112, and picks BMA109.</summary>
     Private Shared Function OpenWithBMA109() As Form1
         Dim form = OpenForm()
-        form.NumericUpDown1.Value = 2000
+        form.NumericUpDown1.Value = 3000
         Pick(form, "BMA109")
         Return form
     End Function
@@ -52,9 +52,7 @@ Public Class PricingTests
 
     <Fact>
     Public Sub PickingAModelShowsTheGroupsAndClearsThePreviousTicks()
-        Using form = OpenForm()
-            form.NumericUpDown1.Value = 3000
-            Pick(form, "BMA109")
+        Using form = OpenWithBMA109()
             form.cbfanProp.Checked = True
             form.cbCoil.Checked = True
             Pick(form, "BMA112")
