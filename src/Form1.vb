@@ -6,7 +6,7 @@ Public Class Form1
     ''' </summary>
     Public Class GlobalVariables
         ''' <summary>
-        ''' Option prices are set only in ComboBox1_SelectedIndexChanged and read by the
+        ''' Option prices are set only in ComboBox1_SelectionChangeCommitted and read by the
         ''' CheckedChanged handlers. They must not change while an option is ticked, or unticking it
         ''' would subtract a different amount than was added.
         ''' </summary>
@@ -229,7 +229,7 @@ Public Class Form1
     ''' This is wired to SelectionChangeCommitted, not SelectedIndexChanged, so it runs only when
     ''' the user picks a model. Items.Clear in NumericUpDown1_ValueChanged does not trigger it.
     ''' </summary>
-    Private Sub ComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox1.SelectionChangeCommitted
+    Private Sub ComboBox1_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles ComboBox1.SelectionChangeCommitted
         ' GroupBox7 is left out here. It is shown only through cbCoil, and unticking cbCoil below
         ' hides it again.
         GroupBox1.Show()
