@@ -998,7 +998,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub mx2_CheckedChanged(sender As Object, e As EventArgs) Handles cbmx2.CheckedChanged
+    Private Sub cbmx2_CheckedChanged(sender As Object, e As EventArgs) Handles cbmx2.CheckedChanged
         If cbmx2.Checked = True Then
             GlobalVariables.g5 = GlobalVariables.g5 + GlobalVariables.mxb2
             GroupBox5.Text = "Mixbox - $" & GlobalVariables.g5
